@@ -1,0 +1,7 @@
+Partial Class CampedMobsDataset
+
+    Partial Public Class CampedMobsDataTable
+
+    End Class
+
+End Class
