@@ -110,9 +110,16 @@ Public Class TableAdapterTests
         pcs.AddPCRow(3, "Carol", Nothing)
         Assert.Equal(3, adapter.Update(pcs))
 
+        Dim data As New ApRadarDataSet()
+        adapter.Fill(data.PC)
+        Assert.True(data.PC.FindByServerID(1).IsNotesNull())
+        data.PC.FindByServerID(1).PCName = "Al"
+        Assert.Equal(1, adapter.Update(data))
+        data.PC.FindByServerID(3).Notes = "crafter"
+        Assert.Equal(1, adapter.Update(data.PC.FindByServerID(3)))
         pcs = adapter.GetData()
-        Assert.True(pcs.FindByServerID(1).IsNotesNull())
-        Assert.Equal("Carol", pcs.FindByServerID(3).PCName)
+        Assert.Equal("Al", pcs.FindByServerID(1).PCName)
+        Assert.Equal("crafter", pcs.FindByServerID(3).Notes)
         Assert.Equal(1, adapter.Delete(3))
         Assert.Equal(1, adapter.GetData().Count)
     End Sub
