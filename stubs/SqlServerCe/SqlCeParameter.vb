@@ -16,4 +16,18 @@ Public Class SqlCeParameter
         Me.SourceVersion = sourceVersion
         Me.Value = value
     End Sub
+
+    ' A date goes to SQLite as ISO 8601 text with a "T", which a DataTable reads back as the same
+    ' Gregorian date whatever the culture's calendar.
+    Public Overrides Property Value() As Object
+        Get
+            Return MyBase.Value
+        End Get
+        Set(ByVal value As Object)
+            If TypeOf value Is Date Then
+                value = CDate(value).ToString("yyyy-MM-ddTHH:mm:ss.FFFFFFF", Global.System.Globalization.CultureInfo.InvariantCulture)
+            End If
+            MyBase.Value = value
+        End Set
+    End Property
 End Class

@@ -184,6 +184,14 @@ Public Class TableAdapterTests
         tods = adapter.GetData()
         Assert.True(tods.FindByServerID(1).IsToDNull())
         Assert.Equal(death, tods.FindByServerID(3).ToD)
+        ' A caller whose culture keeps another calendar reads the same date.
+        Dim culture As Globalization.CultureInfo = Globalization.CultureInfo.CurrentCulture
+        Globalization.CultureInfo.CurrentCulture = New Globalization.CultureInfo("th-TH")
+        Try
+            Assert.Equal(death, adapter.GetData().FindByServerID(3).ToD)
+        Finally
+            Globalization.CultureInfo.CurrentCulture = culture
+        End Try
         Assert.Equal(1, adapter.Delete(3))
         Assert.Equal(1, adapter.GetData().Count)
     End Sub
